@@ -1,7 +1,7 @@
 using Microsoft.VisualBasic;
 using System;
 
-namespace EldeBex{namespace LpSpeInfo2024{ 
+namespace EldeBex.LpSpeInfo2024;
 internal sealed class ModuleProc
 {// === 空白値補正関数 ===
 	/// <summary>
@@ -32,4 +32,3 @@ internal sealed class ModuleProc
 		return ThatsNullRet;
 	}
 }
-}}
