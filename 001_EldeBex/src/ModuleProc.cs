@@ -22,7 +22,7 @@ internal sealed class ModuleProc
 				ThatsNullRet = vValue.ToString();
 			}
 		}
-		catch (Exception ex)
+		catch (Exception)
 		{
 			// Clears the VB Err state so callers checking Err see no leftover error.
 			Information.Err().Clear();
